@@ -1,0 +1,78 @@
+Option Strict Off
+Option Explicit On
+
+Namespace ns_evtAfastTemp
+    
+    ''' <summary>
+    ''' Root of the evtAfastTemp event file: one evtAfastTemp element, created here.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v02_05_00"),  _
+     System.Xml.Serialization.XmlRootAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v02_05_00", IsNullable:=false)>  _
+    Partial Public Class eSocial
+        
+        Private evtAfastTempField As EvtAfastTemp
+        
+        Public Sub New()
+            MyBase.New
+            Me.evtAfastTempField = New EvtAfastTemp()
+        End Sub
+        
+        Public Property evtAfastTemp() As EvtAfastTemp
+            Get
+                Return Me.evtAfastTempField
+            End Get
+            Set
+                Me.evtAfastTempField = value
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v02_05_00")>  _
+    Partial Public Class EvtAfastTemp
+        
+        Private idField As String
+        
+        <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")>  _
+        Public Property Id() As String
+            Get
+                Return Me.idField
+            End Get
+            Set
+                Me.idField = value
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v02_05_00")>  _
+    Partial Public Class EvtAfastTempInfoAfastamentoIniAfastamentoInfoAtestado
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v02_05_00")>  _
+    Partial Public Class EvtAfastTempInfoAfastamentoIniAfastamentoInfoCessao
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v02_05_00")>  _
+    Partial Public Class EvtAfastTempInfoAfastamentoIniAfastamentoInfoMandSind
+    End Class
+    
+End Namespace
