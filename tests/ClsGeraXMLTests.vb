@@ -95,6 +95,72 @@ Public Class ClsGeraXMLTests
         Assert.Equal(id, filho.GetAttribute("Id"))
     End Sub
 
+    ' propriedades: the members followed from the event (an array gets one new item); xml: the path
+    ' written, where it differs: a wrapped array adds its item element, "@" marks an attribute.
+    <Theory>
+    <InlineData(hTipoArquivoXSD.EvtAdmissao, "evtAdmissao", "vinculo.infoContrato.codCargo", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtAfastTemp, "evtAfastTemp", "infoAfastamento.iniAfastamento.infoAtestado.emitente.nmEmit", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtAltCadastral, "evtAltCadastral", "alteracao.dadosTrabalhador.documentos.RIC.nrRic", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtAltCadastral, "evtAltCadastral", "alteracao.dadosTrabalhador.trabEstrangeiro.casadoBr", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtAltContratual, "evtAltContratual", "altContratual.infoContrato.codCargo", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtAqProd, "evtAqProd", "infoAquisProd.ideEstabAdquir.tpAquis.ideProdutor.nrInscProd",
+                "infoAquisProd/ideEstabAdquir/tpAquis/ideProdutor/@nrInscProd")>
+    <InlineData(hTipoArquivoXSD.EvtAvPrevio, "evtAvPrevio", "infoAvPrevio.detAvPrevio.observacao", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtBasesFGTS, "evtBasesFGTS", "infoFGTS.ideEstabLot.infoTrabFGTS.matricula", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtComProd, "evtComProd", "infoComProd.ideEstabel.tpComerc.ideAdquir.nfs.nrDocto", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtContratAvNP, "evtContratAvNP", "remunAvNP.codLotacao", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtConvInterm, "evtConvInterm", "infoConvInterm.localTrab.localTrabInterm.dscLograd", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtDeslig, "evtDeslig", "infoDeslig.verbasResc.dmDev.infoPerApur.infoSaudeColet.detPlano.nmDep",
+                "infoDeslig/verbasResc/dmDev/infoPerApur/ideEstabLot/infoSaudeColet/detOper/detPlano/nmDep")>
+    <InlineData(hTipoArquivoXSD.EvtMonit, "evtMonit", "exMedOcup.aso.exame.obsProc", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtPgtos, "evtPgtos", "ideBenef.infoPgto.idePgtoExt.endExt.nmCid", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtReintegr, "evtReintegr", "infoReintegr.nrProcJud", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtRemun, "evtRemun", "ideTrabalhador.infoComplem.sucessaoVinc.cnpjEmpregAnt", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtRemun, "evtRemun", "dmDev.infoPerAnt.idePeriodo.ideEstabLot.remunPerAnt.matricula",
+                "dmDev/infoPerAnt/ideADC/idePeriodo/ideEstabLot/remunPerAnt/matricula")>
+    <InlineData(hTipoArquivoXSD.EvtRemun, "evtRemun", "dmDev.infoPerApur.remunPerApur.infoSaudeColet.detPlano.nmDep",
+                "dmDev/infoPerApur/ideEstabLot/remunPerApur/infoSaudeColet/detOper/detPlano/nmDep")>
+    <InlineData(hTipoArquivoXSD.EvtRmnRPPS, "evtRmnRPPS", "dmDev.infoPerApur.ideEstab.remunPerApur.itensRemun.codRubr", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtTSVAltContr, "evtTSVAltContr", "infoTSVAlteracao.infoComplementares.infoEstagiario.natEstagio", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtTSVInicio, "evtTSVInicio", "trabalhador.documentos.CNH.nrRegCnh", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtTSVInicio, "evtTSVInicio", "trabalhador.trabEstrangeiro.filhosBr", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtTSVInicio, "evtTSVInicio", "infoTSVInicio.infoComplementares.infoTrabCedido.cnpjCednt", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtTabCarreira, "evtTabCarreira", "infoCarreira.inclusao.dadosCarreira.dscCarreira", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtTabEstab, "evtTabEstab", "infoEstab.inclusao.dadosEstab.cnaePrep", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtTabHorTur, "evtTabHorTur", "infoHorContratual.inclusao.dadosHorContratual.hrEntr", Nothing)>
+    <InlineData(hTipoArquivoXSD.EvtTabLotacao, "evtTabLotacao", "infoLotacao.inclusao.dadosLotacao.tpLotacao", Nothing)>
+    Public Sub GerarArquivo_WritesValuesReachedFromTheEventRoot(tipo As hTipoArquivoXSD, evento As String, propriedades As String, xml As String)
+        Dim raiz As Object = Activator.CreateInstance(GetType(ClsGeraXML).Assembly.GetType("HGeraXML.ns_" & evento & ".eSocial", True))
+        Dim atual As Object = CallByName(raiz, evento, CallType.Get)
+        atual.Id = "ID1"
+        Dim nomes As String() = propriedades.Split("."c)
+        For i As Integer = 0 To nomes.Length - 2
+            Dim p As Reflection.PropertyInfo = atual.GetType().GetProperty(nomes(i))
+            Dim filho As Object = p.GetValue(atual)
+            If p.PropertyType.IsArray Then
+                filho = Activator.CreateInstance(p.PropertyType.GetElementType())
+                Dim lista As Array = Array.CreateInstance(p.PropertyType.GetElementType(), 1)
+                lista.SetValue(filho, 0)
+                p.SetValue(atual, lista)
+            ElseIf filho Is Nothing Then
+                filho = Activator.CreateInstance(p.PropertyType)
+                p.SetValue(atual, filho)
+            End If
+            atual = filho
+        Next
+        CallByName(atual, nomes.Last(), CallType.Let, "12345")
+
+        Assert.Equal(0, gerador.GerarArquivo(tipo, raiz))
+
+        Dim doc As New XmlDocument()
+        doc.Load(Directory.GetFiles(pasta).Single())
+        Dim ns As New XmlNamespaceManager(doc.NameTable)
+        ns.AddNamespace("e", "http://www.esocial.gov.br/schema/evt/" & evento & "/v02_05_00")
+        Dim caminho As IEnumerable(Of String) = ("eSocial/" & evento & "/" & If(xml, propriedades.Replace(".", "/"))).Split("/"c)
+        Dim xpath As String = "/" & String.Join("/", caminho.Select(Function(n) If(n.StartsWith("@"), n, "e:" & n)))
+        Assert.Equal("12345", doc.SelectSingleNode(xpath, ns)?.InnerText)
+    End Sub
+
     <Theory>
     <InlineData(hTipoArquivoXSD.EvtAdmissao)>
     <InlineData(hTipoArquivoXSD.EvtTotConting)>

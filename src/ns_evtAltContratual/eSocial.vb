@@ -38,7 +38,23 @@ Namespace ns_evtAltContratual
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtAltContratual/v02_05_00")>  _
     Partial Public Class EvtAltContratual
         
+        Private altContratualField As EvtAltContratualAltContratual
+        
         Private idField As String
+        
+        Public Sub New()
+            MyBase.New
+            Me.altContratualField = New EvtAltContratualAltContratual()
+        End Sub
+        
+        Public Property altContratual() As EvtAltContratualAltContratual
+            Get
+                Return Me.altContratualField
+            End Get
+            Set
+                Me.altContratualField = value
+            End Set
+        End Property
         
         <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")>  _
         Public Property Id() As String
@@ -105,6 +121,30 @@ Namespace ns_evtAltContratual
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtAltContratual/v02_05_00")>  _
     Partial Public Class THorario
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtAltContratual/v02_05_00")>  _
+    Partial Public Class EvtAltContratualAltContratual
+        
+        Private infoContratoField As EvtAltContratualAltContratualInfoContrato
+        
+        Public Sub New()
+            MyBase.New
+            Me.infoContratoField = New EvtAltContratualAltContratualInfoContrato()
+        End Sub
+        
+        Public Property infoContrato() As EvtAltContratualAltContratualInfoContrato
+            Get
+                Return Me.infoContratoField
+            End Get
+            Set
+                Me.infoContratoField = value
+            End Set
+        End Property
     End Class
     
 End Namespace

@@ -38,7 +38,23 @@ Namespace ns_evtAqProd
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtAqProd/v02_05_00")>  _
     Partial Public Class EvtAqProd
         
+        Private infoAquisProdField As EvtAqProdInfoAquisProd
+        
         Private idField As String
+        
+        Public Sub New()
+            MyBase.New
+            Me.infoAquisProdField = New EvtAqProdInfoAquisProd()
+        End Sub
+        
+        Public Property infoAquisProd() As EvtAqProdInfoAquisProd
+            Get
+                Return Me.infoAquisProdField
+            End Get
+            Set
+                Me.infoAquisProdField = value
+            End Set
+        End Property
         
         <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")>  _
         Public Property Id() As String
@@ -47,6 +63,50 @@ Namespace ns_evtAqProd
             End Get
             Set
                 Me.idField = value
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtAqProd/v02_05_00")>  _
+    Partial Public Class EvtAqProdInfoAquisProd
+        
+        Private ideEstabAdquirField As EvtAqProdInfoAquisProdIdeEstabAdquir
+        
+        Public Sub New()
+            MyBase.New
+            Me.ideEstabAdquirField = New EvtAqProdInfoAquisProdIdeEstabAdquir()
+        End Sub
+        
+        Public Property ideEstabAdquir() As EvtAqProdInfoAquisProdIdeEstabAdquir
+            Get
+                Return Me.ideEstabAdquirField
+            End Get
+            Set
+                Me.ideEstabAdquirField = value
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtAqProd/v02_05_00")>  _
+    Partial Public Class EvtAqProdInfoAquisProdIdeEstabAdquir
+        
+        Private tpAquisField() As EvtAqProdInfoAquisProdIdeEstabAdquirTpAquis
+        
+        <System.Xml.Serialization.XmlElementAttribute("tpAquis")>  _
+        Public Property tpAquis() As EvtAqProdInfoAquisProdIdeEstabAdquirTpAquis()
+            Get
+                Return Me.tpAquisField
+            End Get
+            Set
+                Me.tpAquisField = value
             End Set
         End Property
     End Class

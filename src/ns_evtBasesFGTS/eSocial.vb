@@ -38,7 +38,23 @@ Namespace ns_evtBasesFGTS
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtBasesFGTS/v02_05_00")>  _
     Partial Public Class EvtBasesFGTS
         
+        Private infoFGTSField As EvtBasesFGTSInfoFGTS
+        
         Private idField As String
+        
+        Public Sub New()
+            MyBase.New
+            Me.infoFGTSField = New EvtBasesFGTSInfoFGTS()
+        End Sub
+        
+        Public Property infoFGTS() As EvtBasesFGTSInfoFGTS
+            Get
+                Return Me.infoFGTSField
+            End Get
+            Set
+                Me.infoFGTSField = value
+            End Set
+        End Property
         
         <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")>  _
         Public Property Id() As String
@@ -57,6 +73,18 @@ Namespace ns_evtBasesFGTS
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtBasesFGTS/v02_05_00")>  _
     Partial Public Class EvtBasesFGTSInfoFGTSIdeEstabLot
+        
+        Private infoTrabFGTSField() As EvtBasesFGTSInfoFGTSIdeEstabLotInfoTrabFGTS
+        
+        <System.Xml.Serialization.XmlElementAttribute("infoTrabFGTS")>  _
+        Public Property infoTrabFGTS() As EvtBasesFGTSInfoFGTSIdeEstabLotInfoTrabFGTS()
+            Get
+                Return Me.infoTrabFGTSField
+            End Get
+            Set
+                Me.infoTrabFGTSField = value
+            End Set
+        End Property
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _

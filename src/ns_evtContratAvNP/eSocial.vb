@@ -38,7 +38,19 @@ Namespace ns_evtContratAvNP
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtContratAvNP/v02_05_00")>  _
     Partial Public Class EvtContratAvNP
         
+        Private remunAvNPField() As EvtContratAvNPRemunAvNP
+        
         Private idField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute("remunAvNP")>  _
+        Public Property remunAvNP() As EvtContratAvNPRemunAvNP()
+            Get
+                Return Me.remunAvNPField
+            End Get
+            Set
+                Me.remunAvNPField = value
+            End Set
+        End Property
         
         <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")>  _
         Public Property Id() As String

@@ -38,7 +38,23 @@ Namespace ns_evtConvInterm
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtConvInterm/v02_05_00")>  _
     Partial Public Class EvtConvInterm
         
+        Private infoConvIntermField As EvtConvIntermInfoConvInterm
+        
         Private idField As String
+        
+        Public Sub New()
+            MyBase.New
+            Me.infoConvIntermField = New EvtConvIntermInfoConvInterm()
+        End Sub
+        
+        Public Property infoConvInterm() As EvtConvIntermInfoConvInterm
+            Get
+                Return Me.infoConvIntermField
+            End Get
+            Set
+                Me.infoConvIntermField = value
+            End Set
+        End Property
         
         <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")>  _
         Public Property Id() As String
@@ -65,6 +81,22 @@ Namespace ns_evtConvInterm
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtConvInterm/v02_05_00")>  _
     Partial Public Class EvtConvIntermInfoConvIntermLocalTrab
+        
+        Private localTrabIntermField As EvtConvIntermInfoConvIntermLocalTrabLocalTrabInterm
+        
+        Public Sub New()
+            MyBase.New
+            Me.localTrabIntermField = New EvtConvIntermInfoConvIntermLocalTrabLocalTrabInterm()
+        End Sub
+        
+        Public Property localTrabInterm() As EvtConvIntermInfoConvIntermLocalTrabLocalTrabInterm
+            Get
+                Return Me.localTrabIntermField
+            End Get
+            Set
+                Me.localTrabIntermField = value
+            End Set
+        End Property
     End Class
     
 End Namespace

@@ -38,7 +38,23 @@ Namespace ns_evtDeslig
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtDeslig/v02_05_00")>  _
     Partial Public Class EvtDeslig
         
+        Private infoDesligField As EvtDesligInfoDeslig
+        
         Private idField As String
+        
+        Public Sub New()
+            MyBase.New
+            Me.infoDesligField = New EvtDesligInfoDeslig()
+        End Sub
+        
+        Public Property infoDeslig() As EvtDesligInfoDeslig
+            Get
+                Return Me.infoDesligField
+            End Get
+            Set
+                Me.infoDesligField = value
+            End Set
+        End Property
         
         <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")>  _
         Public Property Id() As String
@@ -161,6 +177,18 @@ Namespace ns_evtDeslig
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtDeslig/v02_05_00")>  _
     Partial Public Class TSaudeColDetOper
+        
+        Private detPlanoField() As TSaudeColDetOperDetPlano
+        
+        <System.Xml.Serialization.XmlElementAttribute("detPlano")>  _
+        Public Property detPlano() As TSaudeColDetOperDetPlano()
+            Get
+                Return Me.detPlanoField
+            End Get
+            Set
+                Me.detPlanoField = value
+            End Set
+        End Property
     End Class
     
 End Namespace

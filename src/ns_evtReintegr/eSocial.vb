@@ -38,7 +38,23 @@ Namespace ns_evtReintegr
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtReintegr/v02_05_00")>  _
     Partial Public Class EvtReintegr
         
+        Private infoReintegrField As EvtReintegrInfoReintegr
+        
         Private idField As String
+        
+        Public Sub New()
+            MyBase.New
+            Me.infoReintegrField = New EvtReintegrInfoReintegr()
+        End Sub
+        
+        Public Property infoReintegr() As EvtReintegrInfoReintegr
+            Get
+                Return Me.infoReintegrField
+            End Get
+            Set
+                Me.infoReintegrField = value
+            End Set
+        End Property
         
         <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")>  _
         Public Property Id() As String

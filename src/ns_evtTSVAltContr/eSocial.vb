@@ -38,7 +38,23 @@ Namespace ns_evtTSVAltContr
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtTSVAltContr/v02_05_00")>  _
     Partial Public Class EvtTSVAltContr
         
+        Private infoTSVAlteracaoField As EvtTSVAltContrInfoTSVAlteracao
+        
         Private idField As String
+        
+        Public Sub New()
+            MyBase.New
+            Me.infoTSVAlteracaoField = New EvtTSVAltContrInfoTSVAlteracao()
+        End Sub
+        
+        Public Property infoTSVAlteracao() As EvtTSVAltContrInfoTSVAlteracao
+            Get
+                Return Me.infoTSVAlteracaoField
+            End Get
+            Set
+                Me.infoTSVAlteracaoField = value
+            End Set
+        End Property
         
         <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")>  _
         Public Property Id() As String
@@ -65,6 +81,54 @@ Namespace ns_evtTSVAltContr
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtTSVAltContr/v02_05_00")>  _
     Partial Public Class EvtTSVAltContrInfoTSVAlteracaoInfoComplementaresInfoEstagiarioSupervisorEstagio
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtTSVAltContr/v02_05_00")>  _
+    Partial Public Class EvtTSVAltContrInfoTSVAlteracao
+        
+        Private infoComplementaresField As EvtTSVAltContrInfoTSVAlteracaoInfoComplementares
+        
+        Public Sub New()
+            MyBase.New
+            Me.infoComplementaresField = New EvtTSVAltContrInfoTSVAlteracaoInfoComplementares()
+        End Sub
+        
+        Public Property infoComplementares() As EvtTSVAltContrInfoTSVAlteracaoInfoComplementares
+            Get
+                Return Me.infoComplementaresField
+            End Get
+            Set
+                Me.infoComplementaresField = value
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtTSVAltContr/v02_05_00")>  _
+    Partial Public Class EvtTSVAltContrInfoTSVAlteracaoInfoComplementares
+        
+        Private infoEstagiarioField As EvtTSVAltContrInfoTSVAlteracaoInfoComplementaresInfoEstagiario
+        
+        Public Sub New()
+            MyBase.New
+            Me.infoEstagiarioField = New EvtTSVAltContrInfoTSVAlteracaoInfoComplementaresInfoEstagiario()
+        End Sub
+        
+        Public Property infoEstagiario() As EvtTSVAltContrInfoTSVAlteracaoInfoComplementaresInfoEstagiario
+            Get
+                Return Me.infoEstagiarioField
+            End Get
+            Set
+                Me.infoEstagiarioField = value
+            End Set
+        End Property
     End Class
     
 End Namespace
