@@ -734,6 +734,7 @@ Public Class ClsGeraXML
             End If
 854:
         Catch ex As Exception
+            Throw ex
         End Try
         Return 0
     End Function
@@ -918,11 +919,6 @@ Public Class ClsGeraXML
         End If
     End Function
 
-    ''' <summary>
-    ''' From here through f052, exceptions do not reach the caller. The message is shown in a
-    ''' MsgBox, which blocks until it is dismissed, and the function returns Erl(). So
-    ''' GerarLoteString and GerarArquivoString never return a stack trace for these event types.
-    ''' </summary>
     Private Function f047EvtTotConting(ByVal pEvento As Object) As Int32
         Try
 371:        Dim eXml As ns_evtTotConting.eSocial
@@ -944,8 +940,7 @@ Public Class ClsGeraXML
 385:
 386:        Return 0
         Catch ex As Exception
-            MsgBox(ex.Message)
-            Return Erl() 'Antigo VbErrorLine - Só funciona com as linhas nomeadas.
+            Throw ex
         End Try
     End Function
 
@@ -965,8 +960,7 @@ Public Class ClsGeraXML
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message)
-            Return Erl() 'Antigo VbErrorLine - Só funciona com as linhas nomeadas.
+            Throw ex
         End Try
 
     End Function
@@ -987,8 +981,7 @@ Public Class ClsGeraXML
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message)
-            Return Erl() 'Antigo VbErrorLine - Só funciona com as linhas nomeadas.
+            Throw ex
         End Try
 
     End Function
@@ -1009,8 +1002,7 @@ Public Class ClsGeraXML
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message)
-            Return Erl() 'Antigo VbErrorLine - Só funciona com as linhas nomeadas.
+            Throw ex
         End Try
 
     End Function
@@ -1031,8 +1023,7 @@ Public Class ClsGeraXML
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message)
-            Return Erl() 'Antigo VbErrorLine - Só funciona com as linhas nomeadas.
+            Throw ex
         End Try
 
     End Function
@@ -1053,8 +1044,7 @@ Public Class ClsGeraXML
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message)
-            Return Erl() 'Antigo VbErrorLine - Só funciona com as linhas nomeadas.
+            Throw ex
         End Try
 
     End Function

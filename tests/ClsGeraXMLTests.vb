@@ -186,6 +186,24 @@ Public Class ClsGeraXMLTests
         Assert.Empty(Arquivos())
     End Sub
 
+    ' Each of these kinds has its own Catch; a write that fails must reach the caller, not return 0.
+    <Theory>
+    <InlineData(hTipoArquivoXSD.EvtTabEstab, "evtTabEstab")>
+    <InlineData(hTipoArquivoXSD.EvtTotConting, "evtTotConting")>
+    <InlineData(hTipoArquivoXSD.EvtConvInterm, "evtConvInterm")>
+    <InlineData(hTipoArquivoXSD.EvtBasesFGTS, "evtBasesFGTS")>
+    <InlineData(hTipoArquivoXSD.EvtFGTS, "evtFGTS")>
+    <InlineData(hTipoArquivoXSD.EvtToxic, "evtToxic")>
+    <InlineData(hTipoArquivoXSD.EvtTreiCap, "evtTreiCap")>
+    Public Sub GerarArquivo_MissingFolderThrows(tipo As hTipoArquivoXSD, evento As String)
+        Dim raiz As Object = Activator.CreateInstance(GetType(ClsGeraXML).Assembly.GetType("HGeraXML.ns_" & evento & ".eSocial", True))
+        CallByName(raiz, evento, CallType.Get).Id = "ID1"
+        gerador.CaminhoArquivo = Path.Combine(pasta, "nada")
+
+        Assert.Throws(Of DirectoryNotFoundException)(Function() gerador.GerarArquivo(tipo, raiz))
+        Assert.Empty(Arquivos())
+    End Sub
+
     <Fact>
     Public Sub GerarLote_WritesTheBatchEnvelopeWithEachEvent()
         Dim admissao As New ns_evtAdmissao.eSocial()
