@@ -232,7 +232,7 @@ Public Class ClsGeraXML
                 Case hTipoArquivoXSD.EvtTotConting
                     Return f047EvtTotConting(pEvento)
                 Case hTipoArquivoXSD.EvtConvInterm
-                    Return f048evtConvInterm(pEvento)
+                    Return f048EvtConvInterm(pEvento)
                 Case hTipoArquivoXSD.EvtBasesFGTS
                     Return f049EvtBasesFGTS(pEvento)
                 Case hTipoArquivoXSD.EvtFGTS
@@ -727,12 +727,10 @@ Public Class ClsGeraXML
                 Return 1
             Else
                 Dim x As System.Xml.Serialization.XmlSerializer = New System.Xml.Serialization.XmlSerializer(eXml.GetType)
-850:            Using sw As StreamWriter = New StreamWriter(Me.mCaminhoArquivo & nomeEvento.ToUpper & "_" & eXml.evtTabEstab.Id.ToUpper & ".xml")
-851:                x.Serialize(sw, eXml)
+                Using sw As StreamWriter = New StreamWriter(Me.mCaminhoArquivo & nomeEvento.ToUpper & "_" & eXml.evtTabEstab.Id.ToUpper & ".xml")
+                    x.Serialize(sw, eXml)
                 End Using
-853:
             End If
-854:
         Catch ex As Exception
             Throw ex
         End Try
@@ -921,30 +919,24 @@ Public Class ClsGeraXML
 
     Private Function f047EvtTotConting(ByVal pEvento As Object) As Int32
         Try
-371:        Dim eXml As ns_evtTotConting.eSocial
-372:        Dim nomeEvento As String = "S1295"
-373:
-374:        eXml = pEvento
-375:        If eXml Is Nothing Then
-376:            Return 1
+            Dim eXml As ns_evtTotConting.eSocial
+            Dim nomeEvento As String = "S1295"
+            eXml = pEvento
+            If eXml Is Nothing Then
+                Return 1
             Else
-378:
-379:            Dim x As System.Xml.Serialization.XmlSerializer = New System.Xml.Serialization.XmlSerializer(eXml.GetType)
-380:
-381:            Using sw As StreamWriter = New StreamWriter(Me.mCaminhoArquivo & nomeEvento.ToUpper & "_" & eXml.evtTotConting.Id.ToUpper & ".xml")
-382:                x.Serialize(sw, eXml)
-383:
+                Dim x As System.Xml.Serialization.XmlSerializer = New System.Xml.Serialization.XmlSerializer(eXml.GetType)
+                Using sw As StreamWriter = New StreamWriter(Me.mCaminhoArquivo & nomeEvento.ToUpper & "_" & eXml.evtTotConting.Id.ToUpper & ".xml")
+                    x.Serialize(sw, eXml)
                 End Using
-384:
             End If
-385:
-386:        Return 0
+            Return 0
         Catch ex As Exception
             Throw ex
         End Try
     End Function
 
-    Private Function f048evtConvInterm(ByVal pEvento As Object) As Int32
+    Private Function f048EvtConvInterm(ByVal pEvento As Object) As Int32
         Try
             Dim eXml As ns_evtConvInterm.eSocial
             Dim nomeEvento As String = "S2260"
@@ -1055,7 +1047,6 @@ Public Class ClsGeraXML
     ''' </summary>
     Private Function fEnvioLoteEventos(ByVal pEvento As Object, ByVal pProtocoloID As String) As Int32
         Dim xml As String
-        Dim Y As XmlDocument = New XmlDocument
         Try
             Dim eXml As NS_EnvioLoteEventos.eSocial = pEvento
             If eXml Is Nothing Then
