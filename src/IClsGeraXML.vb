@@ -4,8 +4,8 @@ Imports System.Xml.Schema
 Imports System.Security.Cryptography.Pkcs
 Imports System.Security.Cryptography
 ''' <summary>
-''' Each Gerar method comes in two forms with the same arguments: one returns an Integer, the other
-''' returns the XML as a String.
+''' Each Gerar method comes in two forms with the same arguments: one returns an Integer code, the
+''' other returns that code as a String, or the stack trace of an exception.
 ''' </summary>
 Public Interface IClsGeraXML
 
